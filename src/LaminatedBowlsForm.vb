@@ -75,7 +75,7 @@ Public Class LaminatedBowlsForm
         SingleBoardRadioButton.Checked = True
     End Sub
 
-    Private Sub NumberOfBoardsTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumberOfBoardsTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumberOfBoardsNumericUpDown.ValueChanged
 
         CheckDivisibility()
 
@@ -601,8 +601,9 @@ Public Class LaminatedBowlsForm
 
             ' Output the calculated radii and angles
 
-            For i = 0 To Idx
-                tbR(i).Text = dr(i).ToString
+            ' Rows past Idx are emptied so no radius of an earlier calculation stays.
+            For i = 0 To 9
+                tbR(i).Text = IIf(i <= Idx, dr(i).ToString, "")
             Next
 
             ' The saw-table angle is the complement of the bowl angle, e.g. 90 - 40 = 50.

@@ -1,0 +1,87 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AboutBox1
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.TitleLabel = New System.Windows.Forms.Label()
+        Me.VersionLabel = New System.Windows.Forms.Label()
+        Me.DescriptionLabel = New System.Windows.Forms.Label()
+        Me.OKButton = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'TitleLabel
+        '
+        Me.TitleLabel.Font = New System.Drawing.Font("Calibri", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TitleLabel.Location = New System.Drawing.Point(12, 12)
+        Me.TitleLabel.Name = "TitleLabel"
+        Me.TitleLabel.Size = New System.Drawing.Size(360, 25)
+        Me.TitleLabel.TabIndex = 0
+        '
+        'VersionLabel
+        '
+        Me.VersionLabel.Location = New System.Drawing.Point(12, 42)
+        Me.VersionLabel.Name = "VersionLabel"
+        Me.VersionLabel.Size = New System.Drawing.Size(360, 20)
+        Me.VersionLabel.TabIndex = 1
+        '
+        'DescriptionLabel
+        '
+        Me.DescriptionLabel.Location = New System.Drawing.Point(12, 67)
+        Me.DescriptionLabel.Name = "DescriptionLabel"
+        Me.DescriptionLabel.Size = New System.Drawing.Size(360, 40)
+        Me.DescriptionLabel.TabIndex = 2
+        Me.DescriptionLabel.Text = "Works out the rings to cut for a bowl turned from one board or from a stack of boards."
+        '
+        'OKButton
+        '
+        Me.OKButton.Location = New System.Drawing.Point(297, 115)
+        Me.OKButton.Name = "OKButton"
+        Me.OKButton.Size = New System.Drawing.Size(75, 23)
+        Me.OKButton.TabIndex = 3
+        Me.OKButton.Text = "OK"
+        Me.OKButton.UseVisualStyleBackColor = True
+        '
+        'AboutBox1
+        '
+        Me.AcceptButton = Me.OKButton
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(384, 150)
+        Me.Controls.Add(Me.TitleLabel)
+        Me.Controls.Add(Me.VersionLabel)
+        Me.Controls.Add(Me.DescriptionLabel)
+        Me.Controls.Add(Me.OKButton)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "AboutBox1"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents TitleLabel As System.Windows.Forms.Label
+    Friend WithEvents VersionLabel As System.Windows.Forms.Label
+    Friend WithEvents DescriptionLabel As System.Windows.Forms.Label
+    Friend WithEvents OKButton As System.Windows.Forms.Button
+
+End Class
