@@ -36,9 +36,14 @@ Public Class LaminatedBowlsFormTests
         Return seen.Select(Function(f) If(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f), f.Name)).Cast(Of String).ToArray()
     End Function
 
+    ' The ten rows of one column, 0 the row numbers and 1 the radii: Load adds each row's number
+    ' box, then its radius box.
+    Private Shared Function Rows(ByVal f As LaminatedBowlsForm, ByVal column As Integer) As String()
+        Return Enumerable.Range(0, 10).Select(Function(k) f.Panel4.Controls(2 * k + column).Text).ToArray()
+    End Function
+
     Private Function Radii() As String()
-        ' Load adds each row's number box, then its radius box.
-        Return Enumerable.Range(0, 10).Select(Function(k) form.Panel4.Controls(2 * k + 1).Text).ToArray()
+        Return Rows(form, 1)
     End Function
 
     Private Function PreviewPages() As Integer
@@ -57,7 +62,7 @@ Public Class LaminatedBowlsFormTests
             Assert.True(main.SingleBoardRadioButton.Checked)
             Assert.True(main.GroupBox2.Visible)
             Assert.False(main.GroupBox1.Visible)
-            Assert.Equal(Enumerable.Range(1, 10).Select(Function(n) n.ToString()), Enumerable.Range(0, 10).Select(Function(k) main.Panel4.Controls(2 * k).Text))
+            Assert.Equal(Enumerable.Range(1, 10).Select(Function(n) n.ToString()), Rows(main, 0))
         End Using
     End Sub
 
