@@ -93,7 +93,7 @@ Public Class LaminatedBowlsForm
         If RingWidthTextBox.Text.Trim = "" Then Return
 
         numberOfBoards = NumberOfBoardsNumericUpDown.Value
-        RingWidth = CInt(RingWidthTextBox.Text)
+        RingWidth = CInt(Val(RingWidthTextBox.Text))
         If numberOfBoards = 0 Then Return
         If RingWidth = 0 Then Return
 
@@ -129,7 +129,7 @@ Public Class LaminatedBowlsForm
         End If
 
         numberOfBoards = NumberOfBoardsNumericUpDown.Value
-        RingWidth = CInt(RingWidthTextBox.Text)
+        RingWidth = CInt(Val(RingWidthTextBox.Text))
         MaxDiskRadius = CInt(Val(MaxDiskRadiusTextBox.Text))
 
         Dim w As Single = (Panel2.Width - 21)
@@ -171,26 +171,32 @@ Public Class LaminatedBowlsForm
         Dim p2 As Size
         Dim rect1 As Rectangle
         ' The outer ring is always drawn. Smaller rings follow while the radius stays at least 30
-        ' pixels, e.g. radius 150 and width 40 give 600, 440, 280 and 120.
+        ' pixels and the ring width is positive, e.g. radius 150 and width 40 give 600, 440, 280
+        ' and 120.
         Do
 
             p1 = New Point(CInt(x_Origin - RadiusP), CInt(y_Origin - RadiusP))
             p2 = New Size(CInt(2 * RadiusP), CInt(2 * RadiusP))
             rect1 = New Rectangle(p1, p2)
             e.Graphics.DrawEllipse(blackPen2, rect1)
-            RadiusP -= (R * CInt(RingWidthTextBox.Text))
+            RadiusP -= (R * RingWidth)
 
 
             '  Do not attempt to draw rings that will not fit within the disk. 
 
             ' Do NOT go outside the panel ... limit when Radius < 30.
             ' to avoid drawing outside the drawing area.
-        Loop While RadiusP >= 30
+        Loop While RadiusP >= 30 AndAlso RingWidth > 0
 
         Dim drawBrush As New System.Drawing.SolidBrush(System.Drawing.Color.Black)
         Dim drawFont As New System.Drawing.Font("Calibri", 12, System.Drawing.FontStyle.Bold)
         e.Graphics.DrawString("Rings for board #1 only are shown. ", drawFont, drawBrush, New Point(50, 50))
         e.Graphics.DrawString("Click Print Preview for complete drawing. ", drawFont, drawBrush, New Point(50, 70))
+        blackPen.Dispose()
+        blackPen2.Dispose()
+        redPen.Dispose()
+        drawBrush.Dispose()
+        drawFont.Dispose()
     End Sub
 
     Private Sub PageSetupButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageSetupButton.Click
@@ -267,14 +273,14 @@ Public Class LaminatedBowlsForm
             e.Graphics.DrawEllipse(blackPen2, rect1)
 
 
-            RadiP = RadiP - cvtFactor * CInt(RingWidthTextBox.Text)
+            RadiP = RadiP - cvtFactor * CInt(RingWidth)
 
 
             '  Do not attempt to draw rings that will not fit within the disk. 
 
             ' Do NOT go outside the panel ... limit when Radius < 30.
             ' to avoid drawing outside the drawing area.
-            If RadiP < 30 Then Exit Do
+            If RadiP < 30 OrElse CInt(RingWidth) <= 0 Then Exit Do
 
 
             NumRings += 1
@@ -399,7 +405,7 @@ Public Class LaminatedBowlsForm
             ' Call this Sub once per page
 
             numberOfBoards = NumberOfBoardsNumericUpDown.Value
-            RingWidth = RingWidthTextBox.Text
+            RingWidth = Val(RingWidthTextBox.Text)
             MaxDiskRadius = Val(MaxDiskRadiusTextBox.Text)
 
 
@@ -421,8 +427,9 @@ Public Class LaminatedBowlsForm
 
                 Dim BoardThicknessMm As Single = Val(BoardThicknessTextBox.Text)
 
-                ' Rounded ring count, e.g. 150 / 40 = 3.75 gives 4 rings per board.
-                NumRings = CInt(MaxDiskRadius / RingWidth)
+                ' Rounded ring count, e.g. 150 / 40 = 3.75 gives 4 rings per board; none for a width
+                ' of 0.
+                NumRings = If(RingWidth > 0, CInt(MaxDiskRadius / RingWidth), 0)
 
                 Dim width As Single = (e.PageBounds.Size.Width - 21)
                 Dim height As Single = (e.PageBounds.Size.Height - 41)
@@ -588,15 +595,15 @@ Public Class LaminatedBowlsForm
             x = Radius
             Idx = 0
             ' Radii drop by CInt(A) from the rim until the next value would fall below a third of
-            ' the radius minus A. With diameter 300, thickness 25 and angle 40 this gives 150,
-            ' 120, 90, 60 and 30; then x = 0 is under 20.2, so the loop stops with Idx = 4. The
-            ' Idx < 9 bound keeps Idx inside dr and tbR, which hold ten entries.
+            ' the radius minus A, or to zero. With diameter 300, thickness 25 and angle 40 this
+            ' gives 150, 120, 90, 60 and 30; then x = 0, so the loop stops with Idx = 4. The exit
+            ' at Idx = 9 fills the tenth entry of dr and tbR and goes no further.
             Do
                 dr(Idx) = Math.Round(x, 1)
                 x = x - CInt(A)
-                If x < (Radius / 3) - A Then Exit Do
+                If x < (Radius / 3) - A OrElse x <= 0 OrElse Idx = 9 Then Exit Do
                 Idx += 1
-            Loop While Idx < 9
+            Loop
 
 
             ' Output the calculated radii and angles

@@ -84,6 +84,14 @@ Public Class LaminatedBowlsFormTests
         form.CalculateButton.PerformClick()
         Assert.Equal({"150", "120", "90", "60", "30", "", "", "", "", ""}, Radii())
         Assert.Equal("50", form.TableAngleTextBox.Text)
+        ' Thin boards fill the tenth row too; a small bowl at a low angle gives no radius of 0 or less.
+        form.boardThickness.Text = "5"
+        form.CalculateButton.PerformClick()
+        Assert.Equal("96", Radii()(9))
+        form.boardThickness.Text = "25"
+        form.BowlDiameterTextBox.Text = "100"
+        form.BowlAngleToHorizontalNumericUpDown.Value = 20
+        Assert.Equal({"50", "", "", "", "", "", "", "", "", ""}, Radii())
     End Sub
 
     <Fact>
@@ -120,6 +128,12 @@ Public Class LaminatedBowlsFormTests
         Assert.False(inkAtRingTop())
         form.DrawRingsButton.PerformClick()
         Assert.True(inkAtRingTop())
+        ' A ring width of 0, or none, draws the outer ring alone.
+        For Each width As String In {"0", ""}
+            form.RingWidthTextBox.Text = width
+            form.DrawRingsButton.PerformClick()
+            Assert.False(inkAtRingTop())
+        Next
     End Sub
 
     <Fact>
@@ -128,6 +142,7 @@ Public Class LaminatedBowlsFormTests
         Assert.Equal({DivisibilityMessage}, Dialogs(Sub() form.RingWidthTextBox.Text = "30"))
         Assert.Empty(Dialogs(Sub() form.RingWidthTextBox.Text = "40"))
         Assert.Equal({DivisibilityMessage}, Dialogs(Sub() form.NumberOfBoardsNumericUpDown.Value = 3))
+        Assert.Empty(Dialogs(Sub() form.RingWidthTextBox.Text = "-"))
     End Sub
 
     <Fact>
@@ -151,6 +166,8 @@ Public Class LaminatedBowlsFormTests
         Assert.Equal({"PrintPreviewDialog1"}, Dialogs(Sub() form.mnuPrintPreviewButton.PerformClick()))
         Assert.Equal(1, PreviewPages())
         form.MultipleBoardRadioButton.PerformClick()
+        Assert.Equal(5, PreviewPages())
+        form.RingWidthTextBox.Text = "0"
         Assert.Equal(5, PreviewPages())
     End Sub
 
