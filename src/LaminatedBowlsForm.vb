@@ -35,7 +35,7 @@ Public Class LaminatedBowlsForm
     Private tb(9) As TextBox
     Private tbR(9) As TextBox
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LaminatedBowlsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Maximized
         PageSetupButton.Visible = False
         PreviewButton.Visible = False
@@ -75,7 +75,7 @@ Public Class LaminatedBowlsForm
         SingleBoardRadioButton.Checked = True
     End Sub
 
-    Private Sub NumberOfBoardsTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumberOfBoardsNumericUpDown.ValueChanged
+    Private Sub NumberOfBoardsNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumberOfBoardsNumericUpDown.ValueChanged
 
         CheckDivisibility()
 
