@@ -138,15 +138,15 @@ Public Class LaminatedBowlsForm
         Dim R1 As New Rectangle(10, 10, w, h)
 
         '  Create pen.
-        Dim blackPen As New Pen(Brushes.Green, 1)
-        Dim blackPen2 As New Pen(Brushes.Black, 2)
+        Dim greenPen As New Pen(Brushes.Green, 1)
+        Dim blackPen As New Pen(Brushes.Black, 2)
         Dim redPen As New Pen(Brushes.Red, 2)
 
         '  Clear the panel before each picture
         e.Graphics.Clear(Panel2.BackColor)
 
         ' Draw rectangle.
-        e.Graphics.DrawRectangle(blackPen, R1)
+        e.Graphics.DrawRectangle(greenPen, R1)
 
         '  Prevent the ring from extending upwards outside the safe rectangle R1
         e.Graphics.SetClip(R1)
@@ -178,7 +178,7 @@ Public Class LaminatedBowlsForm
             p1 = New Point(CInt(x_Origin - RadiusP), CInt(y_Origin - RadiusP))
             p2 = New Size(CInt(2 * RadiusP), CInt(2 * RadiusP))
             rect1 = New Rectangle(p1, p2)
-            e.Graphics.DrawEllipse(blackPen2, rect1)
+            e.Graphics.DrawEllipse(blackPen, rect1)
             RadiusP -= (R * RingWidth)
 
 
@@ -192,8 +192,8 @@ Public Class LaminatedBowlsForm
         Dim drawFont As New System.Drawing.Font("Calibri", 12, System.Drawing.FontStyle.Bold)
         e.Graphics.DrawString("Rings for board #1 only are shown. ", drawFont, drawBrush, New Point(50, 50))
         e.Graphics.DrawString("Click Print Preview for complete drawing. ", drawFont, drawBrush, New Point(50, 70))
+        greenPen.Dispose()
         blackPen.Dispose()
-        blackPen2.Dispose()
         redPen.Dispose()
         drawBrush.Dispose()
         drawFont.Dispose()
@@ -235,12 +235,12 @@ Public Class LaminatedBowlsForm
 
 
         '  Create pen.
-        Dim blackPen As New Pen(Brushes.Green, 1)
-        Dim blackPen2 As New Pen(Brushes.Black, 1)
+        Dim greenPen As New Pen(Brushes.Green, 1)
+        Dim blackPen As New Pen(Brushes.Black, 1)
         Dim redPen As New Pen(Brushes.Red, 2)
 
 
-        e.Graphics.DrawRectangle(blackPen, R1)
+        e.Graphics.DrawRectangle(greenPen, R1)
 
         '  Prevent the ring from extending upwards outside the safe rectangle R1
 
@@ -270,7 +270,7 @@ Public Class LaminatedBowlsForm
             p1 = New Point(CInt(x_Origin - RadiP), CInt(y_Origin - RadiP))
             p2 = New Size(CInt(2 * RadiP), CInt(2 * RadiP))
             rect1 = New Rectangle(p1, p2)
-            e.Graphics.DrawEllipse(blackPen2, rect1)
+            e.Graphics.DrawEllipse(blackPen, rect1)
 
 
             RadiP = RadiP - cvtFactor * CInt(RingWidth)
@@ -288,14 +288,14 @@ Public Class LaminatedBowlsForm
 
         Dim drawBrush As New System.Drawing.SolidBrush(System.Drawing.Color.Black)
         Dim drawFont As New System.Drawing.Font("Calibri", 14, System.Drawing.FontStyle.Underline)
-        Dim drawFont12 As New System.Drawing.Font("Calibri", 9, System.Drawing.FontStyle.Regular)
+        Dim drawFont9 As New System.Drawing.Font("Calibri", 9, System.Drawing.FontStyle.Regular)
 
         e.Graphics.DrawString("Rings to cut for Board: " & PageNum.ToString, drawFont, drawBrush, New Point(50, 50))
 
 
         ' The swatch uses the same brush as this board's layers on the summary page.
         e.Graphics.FillRectangle(MyBrushes.Item(PageNum - 1), 50, 90, 100, 20)
-        e.Graphics.DrawString("Note: Only half the board is shown in the diagrams. " & PageNum.ToString, drawFont12, drawBrush, New Point(50, 130))
+        e.Graphics.DrawString("Note: Only half the board is shown in the diagrams. " & PageNum.ToString, drawFont9, drawBrush, New Point(50, 130))
 
     End Sub
 
@@ -353,8 +353,8 @@ Public Class LaminatedBowlsForm
             Dim y_Origin As Single = 400
 
 
-            Dim Page As Single
-            Dim PageP, Rec As Rectangle
+            Dim ArcRadius As Single
+            Dim HalfBoard, Rec As Rectangle
             Dim RecP As Point
 
 
@@ -362,28 +362,28 @@ Public Class LaminatedBowlsForm
 
                 ' Arcs use 2 print units per millimetre of radius, so the drawing is not to scale.
                 ' The page text says so and refers to the radii table.
-                Page = 2 * Val(tbR(j).Text())
-                RecP = New Point(CInt(x_Origin - Page), CInt(y_Origin - Page))
-                Dim size1 As New Size(CInt(2 * Page), CInt(2 * Page))
+                ArcRadius = 2 * Val(tbR(j).Text())
+                RecP = New Point(CInt(x_Origin - ArcRadius), CInt(y_Origin - ArcRadius))
+                Dim size1 As New Size(CInt(2 * ArcRadius), CInt(2 * ArcRadius))
 
 
                 Rec = New Rectangle(RecP, size1)
                 ' A start of -90 with a sweep of 180 draws the right half of each circle, matching
                 ' the half board drawn beside it.
                 e.Graphics.DrawArc(greenPen, Rec, startAngle, sweepAngle)
-                Dim ptx As New Point(CInt(x_Origin - 20), CInt(y_Origin + Page - 10))
+                Dim ptx As New Point(CInt(x_Origin - 20), CInt(y_Origin + ArcRadius - 10))
                 e.Graphics.DrawString((j + 1).ToString, drawFont12, drawBrush, ptx)
             Next
             e.Graphics.DrawLine(blackPen, x_Origin - 10, y_Origin, x_Origin + 10, y_Origin)
             e.Graphics.DrawLine(blackPen, x_Origin, y_Origin - 10, x_Origin, y_Origin + 10)
 
-            Page = 2 * Val(tbR(0).Text())
+            ArcRadius = 2 * Val(tbR(0).Text())
             ' This rectangle runs from the centre line rightwards, as wide as the outer radius and
             ' as tall as its diameter, framing the half board.
-            RecP = New Point(CInt(x_Origin), CInt(y_Origin - Page))
-            Dim size0 As New Size(CInt(Page), CInt(2 * Page))
-            PageP = New Rectangle(RecP, size0)
-            e.Graphics.DrawRectangle(blackPen, PageP)
+            RecP = New Point(CInt(x_Origin), CInt(y_Origin - ArcRadius))
+            Dim size0 As New Size(CInt(ArcRadius), CInt(2 * ArcRadius))
+            HalfBoard = New Rectangle(RecP, size0)
+            e.Graphics.DrawRectangle(blackPen, HalfBoard)
             Dim yd As Single = 600
             e.Graphics.DrawString("Half Board.", drawFont, drawBrush, New Point(50, CInt(yd)))
             yd = yd + 28
@@ -444,9 +444,9 @@ Public Class LaminatedBowlsForm
 
                 Dim yT As Single = 50
                 Dim i As Integer
-                Dim x1, y1, h1, w1 As Single
+                Dim x1, y1, diameter1, thickness1 As Single
                 Dim R1 As Rectangle
-                Dim Brush4 As Brush
+                Dim boardBrush As Brush
                 Dim j As Integer
 
 
@@ -457,23 +457,23 @@ Public Class LaminatedBowlsForm
                     ' Board i starts (i - 1) thicknesses below the first.
                     y1 = (yT + (i - 1) * BoardThicknessMm) * cvtFactor
                     x1 = x_Origin - (Rad * cvtFactor)
-                    Brush4 = MyBrushes.Item(i - 1)
+                    boardBrush = MyBrushes.Item(i - 1)
 
                     '  Draw the rings for each board for this last page.
 
                     For j = 1 To NumRings
-                        h1 = 2 * Rad * cvtFactor
+                        diameter1 = 2 * Rad * cvtFactor
 
                         Width1 = RingWidth * cvtFactor
-                        w1 = BoardThicknessMm * cvtFactor
+                        thickness1 = BoardThicknessMm * cvtFactor
 
-                        R1 = New Rectangle(CInt(x1), CInt(y1), CInt(h1), CInt(w1))
+                        R1 = New Rectangle(CInt(x1), CInt(y1), CInt(diameter1), CInt(thickness1))
 
-                        e.Graphics.FillRectangle(Brush4, New Rectangle(CInt(x1), CInt(y1), CInt(Width1), CInt(w1)))
+                        e.Graphics.FillRectangle(boardBrush, New Rectangle(CInt(x1), CInt(y1), CInt(Width1), CInt(thickness1)))
 
                         ' Only the two ends of each row are filled, one ring width each. The
-                        ' outline below spans the full diameter h1.
-                        e.Graphics.FillRectangle(Brush4, New Rectangle(CInt(x1 + h1 - Width1), CInt(y1), CInt(Width1), CInt(w1)))
+                        ' outline below spans the full diameter, diameter1.
+                        e.Graphics.FillRectangle(boardBrush, New Rectangle(CInt(x1 + diameter1 - Width1), CInt(y1), CInt(Width1), CInt(thickness1)))
 
 
                         e.Graphics.DrawRectangle(blackPen, R1)
