@@ -119,9 +119,7 @@ Public Class LaminatedBowlsForm
 
 
         Dim R As Single
-        Dim Radius, RadiusP As Single
-
-        Dim PR As Single
+        Dim RadiusP As Single
 
         ' Nothing is drawn until Draw Rings has been clicked at least once.
         If DrawCnt = 0 Then
@@ -160,11 +158,9 @@ Public Class LaminatedBowlsForm
         e.Graphics.DrawLine(redPen, x_Origin, y_Origin - 20, x_Origin, y_Origin)
 
         '  Draw the rings with outermost first.
-        PR = MaxDiskRadius
         ' Screen scale is 4 pixels per millimetre.
         R = 4
-        Radius = PR * R
-        RadiusP = Radius
+        RadiusP = MaxDiskRadius * R
 
         ' Create points that define ellipse.
         Dim p1 As Point
@@ -222,11 +218,6 @@ Public Class LaminatedBowlsForm
     End Sub
 
     Private Sub DrawPage(ByVal Radius As Single, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
-        Dim PR As Single
-
-        ' Radius arrives in millimetres and is converted to print units here.
-        PR = Radius * cvtFactor
-
         Dim width As Single = (e.PageBounds.Size.Width - 21)
         Dim height As Single = (e.PageBounds.Size.Height - 41)
 
@@ -257,7 +248,8 @@ Public Class LaminatedBowlsForm
 
         '  Draw the rings with outermost first.
 
-        Dim RadiP As Single = PR
+        ' Radius arrives in millimetres and is converted to print units here.
+        Dim RadiP As Single = Radius * cvtFactor
 
         ' Create points that define ellipse.
         Dim p1 As Point
@@ -362,7 +354,7 @@ Public Class LaminatedBowlsForm
 
                 ' Arcs use 2 print units per millimetre of radius, so the drawing is not to scale.
                 ' The page text says so and refers to the radii table.
-                ArcRadius = 2 * Val(tbR(j).Text())
+                ArcRadius = 2 * Val(tbR(j).Text)
                 RecP = New Point(CInt(x_Origin - ArcRadius), CInt(y_Origin - ArcRadius))
                 Dim size1 As New Size(CInt(2 * ArcRadius), CInt(2 * ArcRadius))
 
@@ -377,7 +369,7 @@ Public Class LaminatedBowlsForm
             e.Graphics.DrawLine(blackPen, x_Origin - 10, y_Origin, x_Origin + 10, y_Origin)
             e.Graphics.DrawLine(blackPen, x_Origin, y_Origin - 10, x_Origin, y_Origin + 10)
 
-            ArcRadius = 2 * Val(tbR(0).Text())
+            ArcRadius = 2 * Val(tbR(0).Text)
             ' This rectangle runs from the centre line rightwards, as wide as the outer radius and
             ' as tall as its diameter, framing the half board.
             RecP = New Point(CInt(x_Origin), CInt(y_Origin - ArcRadius))
@@ -464,7 +456,6 @@ Public Class LaminatedBowlsForm
                     For j = 1 To NumRings
                         diameter1 = 2 * Rad * cvtFactor
 
-                        Width1 = RingWidth * cvtFactor
                         thickness1 = BoardThicknessMm * cvtFactor
 
                         R1 = New Rectangle(CInt(x1), CInt(y1), CInt(diameter1), CInt(thickness1))
@@ -579,11 +570,11 @@ Public Class LaminatedBowlsForm
             ' A is the horizontal step between ring radii for one board thickness at the given
             ' wall angle, thickness / tan(angle). With 25 mm and 40 degrees, A is about 29.8 mm.
             ' The angle is limited to 20..60, so the tangent is never zero.
-            A = (Val(boardThickness.Text) / Math.Tan((Convert.ToDouble(BowlAngleToHorizontalNumericUpDown.Value) * (Math.PI / 180))))
+            A = (Val(boardThickness.Text) / Math.Tan(BowlAngleToHorizontalNumericUpDown.Value * (Math.PI / 180)))
             Radius = 0.5 * Val(BowlDiameterTextBox.Text)
             ' Val gives 0 for empty or non-numeric text, so such input is rejected here, as are
             ' diameters under 100 mm.
-            If Radius < 50.0! Then
+            If Radius < 50 Then
                 MsgBox("Bowl maximum diameter may be in error or value is too small. Maximum bowl diameter must be at least 100mm")
                 Return
             End If
